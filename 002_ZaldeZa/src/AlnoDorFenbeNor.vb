@@ -52,9 +52,11 @@ Public Class AlnoDorFenbeNor
         binding.MaxBufferPoolSize = 100000000
         binding.ReaderQuotas.MaxArrayLength = 100000000
 
+        ' The program's configuration may name each address (appSettings); otherwise the
+        ' address written here is used.
         Dim addressString As String = If(UsaServerDiTest,
-            "https://testsdc2csolution.solutiondocondemand.com/Repositoryservice.svc",
-            "https://sdc2csolution.solutiondocondemand.com/Repositoryservice.svc")
+            If(ConfigurationManager.AppSettings("RepositoryServiceTestUrl"), "https://testsdc2csolution.solutiondocondemand.com/Repositoryservice.svc"),
+            If(ConfigurationManager.AppSettings("RepositoryServiceUrl"), "https://sdc2csolution.solutiondocondemand.com/Repositoryservice.svc"))
         Dim address = New EndpointAddress(addressString)
         Dim newClient = New AlnoDorFenbeNorPROD.RepositoryServiceClient(binding, address)
 
@@ -95,8 +97,8 @@ Public Class AlnoDorFenbeNor
         binding.ReaderQuotas.MaxArrayLength = 100000000
 
         Dim addressString As String = If(UsaServerDiTest,
-            "https://testformpa2.solutiondocondemand.com/SolutionDOC/Service_SolutionDOC_Main.asmx",
-            "https://legal.solutiondocondemand.com/SolutionDOC/Service_SolutionDOC_Main.asmx")
+            If(ConfigurationManager.AppSettings("SolutionDocServiceTestUrl"), "https://testformpa2.solutiondocondemand.com/SolutionDOC/Service_SolutionDOC_Main.asmx"),
+            If(ConfigurationManager.AppSettings("SolutionDocServiceUrl"), "https://legal.solutiondocondemand.com/SolutionDOC/Service_SolutionDOC_Main.asmx"))
         Dim address = New EndpointAddress(addressString)
         Dim newClient = New FenbeNorWS.CalriTec.Service_SolutionDocSoapClient(binding, address)
 
