@@ -121,6 +121,19 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub ConservazioneTester_CreateDocument_AsksIdZipAndSignatures_ThenReportsTheCall()
+        Dim zip As String = Path.Combine(Path.GetTempPath(), "pdv-" & Guid.NewGuid().ToString() & ".zip")
+        File.WriteAllBytes(zip, {80, 75, 5, 6})
+        Using f As ConservazioneTester = NewConservazioneTester()
+            Dim shown As List(Of String) = Dialogs.TextsShownBy(f.Button8, "rep-1", zip)
+            Assert.Equal(2, shown.Count)
+            Assert.Equal("Verifica firme file?", shown(0))
+            Assert.Contains(" - pRepositoryId_Opzionale = rep-1 - pZipFilePathName = " & zip & " - pPdV_VerificaFirmaFiles = False", shown(1))
+        End Using
+        Assert.Contains("pZipFilePathName Length = 4", ErrorLogTests.LogText())
+    End Sub
+
+    <Fact>
     Public Sub VuotaCampi_EmptiesEveryField()
         Using f As New ConservazioneTester()
             f.Show()
