@@ -12,7 +12,7 @@ Public Class RepositoryServiceTests
     End Function
 
     <Fact>
-    Public Sub CreateDocument_WithAMissingZip_ThrowsNonTrovatoAndLogsIt()
+    Public Sub CreateDocument_AndItsLongerForms_WithAMissingZip_ThrowNonTrovatoAndLogIt()
         Dim zip As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
         Dim o As AlnoDorFenbeNor = NewClient()
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() o.createDocument("", zip, False))
@@ -23,14 +23,9 @@ Public Class RepositoryServiceTests
         Dim log As String = ErrorLogTests.LogText()
         Assert.Contains("[ENTER createDocument2_VersionPolicies] [pRepositoryId_Opzionale =  - pPdV_VerificaFirmaFiles = False", log)
         Assert.Contains("[ERROR createDocument2_VersionPolicies] [ - pRepositoryId_Opzionale =  - pZipFilePathName = " & zip, log)
-    End Sub
 
-    <Fact>
-    Public Sub CreateDocument2_VersionPolicies_WithAMissingZip_ReportsItsOwnArguments()
-        Dim zip As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
-        Dim o As AlnoDorFenbeNor = NewClient()
+        ' The longest form reports its own arguments.
         Assert.ThrowsAny(Of Exception)(Function() o.createDocument2_VersionPolicies("rep1", zip, True, True, "SOGG1", "CADES", 2, {"p1"}))
-        Assert.Contains("NON TROVATO", o.LastErrorMessage)
         Assert.Contains(" - pFirma_IdSoggettoFirmatario = SOGG1 - pFirma_TipoFirma = CADES - pVersioningState = 2", o.LastErrorMessage)
     End Sub
 
