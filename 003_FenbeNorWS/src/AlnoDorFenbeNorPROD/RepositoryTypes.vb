@@ -252,6 +252,11 @@ Namespace AlnoDorFenbeNorPROD
         read = 1
     End Enum
     
+    ''' <summary>
+    ''' This enum and the CostantiSdC ones below are not part of the published standard, and no
+    ''' member of theirs is read or set by this program: each lists only a few members, not the
+    ''' service's whole list, so a value the service sends beyond them fails to deserialize.
+    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.Runtime.Serialization.DataContractAttribute(Name:="RelevantDocumentAgentType", [Namespace]:="http://schemas.datacontract.org/2004/07/WcfConservazione")>  _
     Public Enum RelevantDocumentAgentType

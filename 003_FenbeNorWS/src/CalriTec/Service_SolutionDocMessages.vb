@@ -1384,7 +1384,11 @@ Namespace CalriTec
         Public GetStatoDocumentiArchiviati_DataSetResult As System.Data.DataSet
     End Class
     
-    '''<remarks/>
+    ''' <summary>
+    ''' No member of this enum or of the four below is read or set by this program: each lists only
+    ''' a few members, not the service's whole list, so a value the service sends beyond them
+    ''' fails to deserialize.
+    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
      System.SerializableAttribute(),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
