@@ -6,7 +6,7 @@ Imports ZaldeZa
 ''' </summary>
 Public Class DocumentServiceTests
 
-    Private Shared Function NewClient(Optional password As String = "YOUR_PASSWORD") As AlnoDorFenbeNor
+    Friend Shared Function NewClient(Optional password As String = "YOUR_PASSWORD") As AlnoDorFenbeNor
         Return New AlnoDorFenbeNor() With {.UsaServerDiTest = True, .NomeUtente = "IT00000000000", .Password = password}
     End Function
 

@@ -7,14 +7,10 @@ Imports ZaldeZa
 ''' </summary>
 Public Class RepositoryServiceTests
 
-    Private Shared Function NewClient() As AlnoDorFenbeNor
-        Return New AlnoDorFenbeNor() With {.UsaServerDiTest = True, .NomeUtente = "IT00000000000", .Password = "YOUR_PASSWORD"}
-    End Function
-
     <Fact>
     Public Sub CreateDocument_AndItsLongerForms_WithAMissingZip_ThrowNonTrovatoAndLogIt()
         Dim zip As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
-        Dim o As AlnoDorFenbeNor = NewClient()
+        Dim o As AlnoDorFenbeNor = DocumentServiceTests.NewClient()
         Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Function() o.createDocument("", zip, False))
         Assert.Contains("Errore: file " & zip & " NON TROVATO", ex.ToString())
         Assert.Contains("Errore: file " & zip & " NON TROVATO", o.LastErrorMessage)
@@ -32,7 +28,7 @@ Public Class RepositoryServiceTests
     <Fact>
     Public Sub CheckIndicePdV_WithAMissingZip_FailsBeforeTheCall()
         Dim zip As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
-        Dim o As AlnoDorFenbeNor = NewClient()
+        Dim o As AlnoDorFenbeNor = DocumentServiceTests.NewClient()
         Assert.ThrowsAny(Of Exception)(Function() o.checkIndicePdV(zip, True))
         Assert.Contains("Exception type: System.IO.FileNotFoundException", o.LastErrorMessage)
         Assert.Contains(" - pZipFilePathName = " & zip & " - pPdV_VerificaFirmaFiles = True", o.LastErrorMessage)
@@ -41,7 +37,7 @@ Public Class RepositoryServiceTests
     <Fact>
     Public Sub ExportRdV_Failing_LeavesItsDebugDataAndTheDump()
         Dim target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zip")
-        Dim o As AlnoDorFenbeNor = NewClient()
+        Dim o As AlnoDorFenbeNor = DocumentServiceTests.NewClient()
         Assert.ThrowsAny(Of Exception)(Function() o.exportRdV("0000", target, False))
         Assert.Contains(" - pIdRdV = 0000 - pSaveZipFilePathName = " & target & " - pOverwriteExistingFile = False", o.LastErrorMessage)
         Assert.False(String.IsNullOrEmpty(o.LastErrorDump))
