@@ -55,6 +55,8 @@ Namespace Utils
                 EscapedRtfHexChar.Add(i, Escaped)
             Next
 
+            rtf.Dispose()
+
         End Sub
         ' ---------------------------------------------------------------------------
         Public Shared Function EscapeRtfHexChar(c As Char) As String
@@ -240,6 +242,7 @@ Namespace Utils
                 Dim buff = New Byte(pLength - 1) {}
                 Dim binBuff(pLength - 1) As Char
                 RNG.GetBytes(buff)
+                RNG.Dispose()
                 For i As Integer = 0 To CByte(pLength - 1)
                     Dim ci As Integer
                     ' Bytes 129..255 (127 values) become letters and bytes 0..128 (129 values)
@@ -446,7 +449,7 @@ Namespace Utils
             If pMaxNumberOfEnumeratedElement = -1 Then
                 EndForIndex = pArray.Length - 1
             Else
-                If pMaxNumberOfEnumeratedElement < (pArray.Length - 1) Then
+                If pMaxNumberOfEnumeratedElement < pArray.Length Then
                     EndForIndex = pMaxNumberOfEnumeratedElement - 1
                 Else
                     EndForIndex = pArray.Length - 1
