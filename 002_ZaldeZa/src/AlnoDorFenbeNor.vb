@@ -116,6 +116,24 @@ Public Class AlnoDorFenbeNor
         Return System.Text.Encoding.ASCII.GetBytes(Password)
     End Function
 
+    Private Sub CloseClient(pClient As ICommunicationObject)
+        If pClient Is Nothing Then Return
+        Try
+            If pClient.State = CommunicationState.Faulted Then
+                pClient.Abort()
+            Else
+                pClient.Close()
+            End If
+        Catch
+            ' Abort can fail too, for a channel that could not be made; the call's own result or
+            ' error stands.
+            Try
+                pClient.Abort()
+            Catch
+            End Try
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Contructor"
@@ -171,9 +189,10 @@ Public Class AlnoDorFenbeNor
             pPdV_VerificaFirmaFiles As Boolean
         ) As String()
 
+        Dim containerService As AlnoDorFenbeNorPROD.RepositoryServiceClient = Nothing
         Try
 
-            Dim containerService = GetWsFenbeNorClient()
+            containerService = GetWsFenbeNorClient()
 
             Dim vParemeters As New Dictionary(Of String, Object)
             vParemeters.Add("PdV_VerificaFirmaFiles", pPdV_VerificaFirmaFiles)
@@ -195,6 +214,8 @@ Public Class AlnoDorFenbeNor
             ' & treats Nothing as an empty string, so building this text cannot itself throw.
             Dim cDebugData As String = " - pZipFilePathName = " & pZipFilePathName & " - pPdV_VerificaFirmaFiles = " & pPdV_VerificaFirmaFiles
             Throw New Exception(ManageError(ex, cDebugData), innerException:=ex)
+        Finally
+            CloseClient(containerService)
         End Try
 
     End Function
@@ -243,10 +264,12 @@ Public Class AlnoDorFenbeNor
     <DispId(8)>
     Public Function exportRdV(pIdRdV As String, pSaveZipFilePathName As String, pOverwriteExistingFile As Boolean) As Boolean
 
+        Dim vClient As AlnoDorFenbeNorPROD.RepositoryServiceClient = Nothing
         Try
             ' The RdV is downloaded before the target is checked, so the service is called even
             ' when nothing gets written.
-            Dim RdV As Byte() = GetWsFenbeNorClient().exportRdV(pIdRdV)
+            vClient = GetWsFenbeNorClient()
+            Dim RdV As Byte() = vClient.exportRdV(pIdRdV)
 
             If pOverwriteExistingFile Then
                 File.WriteAllBytes(pSaveZipFilePathName, RdV)
@@ -265,17 +288,23 @@ Public Class AlnoDorFenbeNor
         Catch ex As Exception
             Dim cDebugData As String = " - pIdRdV = " & pIdRdV & " - pSaveZipFilePathName = " & pSaveZipFilePathName & " - pOverwriteExistingFile = " & pOverwriteExistingFile
             Throw New Exception(ManageError(ex, cDebugData), innerException:=ex)
+        Finally
+            CloseClient(vClient)
         End Try
 
     End Function
 
     <DispId(9)>
     Public Function checkArchiviazionePdV(pIdPdV As String) As Object
+        Dim vClient As AlnoDorFenbeNorPROD.RepositoryServiceClient = Nothing
         Try
-            Return GetWsFenbeNorClient().checkArchiviazionePdV(pIdPdV)
+            vClient = GetWsFenbeNorClient()
+            Return vClient.checkArchiviazionePdV(pIdPdV)
         Catch ex As Exception
             Dim cDebugData As String = " - pIdPdV = " & pIdPdV
             Throw New Exception(ManageError(ex, cDebugData), innerException:=ex)
+        Finally
+            CloseClient(vClient)
         End Try
 
     End Function
@@ -408,6 +437,7 @@ Public Class AlnoDorFenbeNor
 
     <DispId(13)>
     Public Function createDocument2_VersionPolicies(pRepositoryId_Opzionale As String, pZipFilePathName As String, pPdV_VerificaFirmaFiles As Boolean, pFirma_OggettiProduttore As Boolean, pFirma_IdSoggettoFirmatario As String, pFirma_TipoFirma As String, pVersioningState As Integer, pPolicies() As String) As String
+        Dim vClient As AlnoDorFenbeNorPROD.RepositoryServiceClient = Nothing
         Try
 
             ' Entry logging has its own Try so that a logging failure never stops the upload.
@@ -430,7 +460,7 @@ Public Class AlnoDorFenbeNor
             End Try
 
 
-            Dim vClient = GetWsFenbeNorClient()
+            vClient = GetWsFenbeNorClient()
 
             Dim pParemeters = New Dictionary(Of String, Object)
             ' Flags are sent as the text "True"/"False"; checkIndicePdV sends its flag as a
@@ -485,6 +515,8 @@ Public Class AlnoDorFenbeNor
                 " - pFirma_TipoFirma = " & Utils.NullToString(pFirma_TipoFirma, "") &
                 " - pVersioningState = " & Utils.NullToString(pVersioningState, "")
             Throw New Exception(ManageError(ex, cDebugData), innerException:=ex)
+        Finally
+            CloseClient(vClient)
         End Try
     End Function
 
@@ -503,8 +535,10 @@ Public Class AlnoDorFenbeNor
 
     <DispId(15)>
     Public Function GetRepositoryID() As String
+        Dim vClient As AlnoDorFenbeNorPROD.RepositoryServiceClient = Nothing
         Try
-            Dim vRes() As AlnoDorFenbeNorPROD.RepositoryEntry = GetWsFenbeNorClient.getRepositories()
+            vClient = GetWsFenbeNorClient()
+            Dim vRes() As AlnoDorFenbeNorPROD.RepositoryEntry = vClient.getRepositories()
 
             ' Exactly one repository is required; zero or several throw, listing each name = id
             ' pair.
@@ -519,6 +553,8 @@ Public Class AlnoDorFenbeNor
             End If
         Catch ex As Exception
             Throw New Exception(ManageError(ex), innerException:=ex)
+        Finally
+            CloseClient(vClient)
         End Try
     End Function
 
