@@ -42,6 +42,17 @@ Public Class ErrorLogTests
             Assert.Equal(100001, added.Length)
             Assert.Contains("ULTIMA " & marker, added)
             Assert.Equal(before, New FileInfo(DefaultLog).Length)
+
+            ' "è" takes two bytes, and the two fillers have the same length with the letters shifted
+            ' by one byte, so with one of them the cut falls inside a letter. The kept tail still
+            ' fills the limit exactly and ends with the newest line whole.
+            Dim accented As New String("è"c, 75000)
+            For Each filler As String In {"a" & accented, accented & "a"}
+                File.WriteAllText(AddedLog, filler)
+                ReallyCommonCommand.LogMessage("ACCENTATA " & marker)
+                Assert.Equal(100001, New FileInfo(AddedLog).Length)
+                Assert.EndsWith("]" & vbCrLf & Environment.NewLine, File.ReadAllText(AddedLog))
+            Next
         Finally
             ErrorLog.MaxLogSize = ErrorLog.defaultMaxLogSize
         End Try

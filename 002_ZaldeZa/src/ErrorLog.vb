@@ -144,11 +144,13 @@ Public Class ErrorLog
         '-----------------------------------------------
         Try
 
-            'Inserisco il path solo se non è già inserito e se la directory è valida
-            If Not logFileNameCollection.Contains((LogFileFullPathName.ToLower)) AndAlso IO.Directory.Exists(IO.Path.GetDirectoryName(LogFileFullPathName.ToLower)) Then
-                'Ok inserisco
-                logFileNameCollection.Add((LogFileFullPathName.ToLower))
-            End If
+            SyncLock (logFileNameCollection)
+                'Inserisco il path solo se non è già inserito e se la directory è valida
+                If Not logFileNameCollection.Contains((LogFileFullPathName.ToLower)) AndAlso IO.Directory.Exists(IO.Path.GetDirectoryName(LogFileFullPathName.ToLower)) Then
+                    'Ok inserisco
+                    logFileNameCollection.Add((LogFileFullPathName.ToLower))
+                End If
+            End SyncLock
 
         Catch ex As Exception
             ' Reached, for example, when the path is Nothing and ToLower throws. Paths are
@@ -799,19 +801,19 @@ Public Class ErrorLog
                 ' to both. Both default to UTF-8.
                 Sr = New BinaryReader(fs)
                 Sw = New BinaryWriter(fs)
-                'Imposta lunghezza dello array (LogFileArray) dati caricati come stringa.
-                Dim LogFileArray(FinalDimensionAfterInitialPartRemoved_Bytes + 10) As Char
-                'Leggo l'array di caratteri che parte dagli ultimi FinalDimensionAfterInitialPartRemoved_Bytes bytes del file           
+                'Imposta lunghezza dello array (LogFileArray) dati caricati come byte.
+                Dim LogFileArray(FinalDimensionAfterInitialPartRemoved_Bytes + 10) As Byte
+                'Leggo l'array di byte che parte dagli ultimi FinalDimensionAfterInitialPartRemoved_Bytes bytes del file           
                 Sr.BaseStream.Position = fi.Length - FinalDimensionAfterInitialPartRemoved_Bytes
                 ' The start offset is a byte position and can fall inside a line, so the kept
                 ' text usually begins with a partial line. Example: a 10,000,050-byte file
                 ' with a 7,000,000-byte tail is read from offset 3,000,050.
-                LogFileArray = Sr.ReadChars(FinalDimensionAfterInitialPartRemoved_Bytes)
+                LogFileArray = Sr.ReadBytes(FinalDimensionAfterInitialPartRemoved_Bytes)
 
                 'Riscrivo da capo il file.
                 Sw.BaseStream.Position = 0
-                ' The kept tail overwrites the file from offset 0. For ASCII text it fills
-                ' exactly the first FinalDimensionAfterInitialPartRemoved_Bytes bytes.
+                ' The kept tail overwrites the file from offset 0. It fills exactly the
+                ' first FinalDimensionAfterInitialPartRemoved_Bytes bytes.
                 Sw.Write(LogFileArray)
                 ' Cuts away the old content past the kept tail.
                 Sw.BaseStream.SetLength(FinalDimensionAfterInitialPartRemoved_Bytes)
