@@ -12,9 +12,9 @@ Friend Module Utils
     ''' <param name="pIntegerObj"></param>
     ''' <returns></returns>
     Public Function NullToNullableInt(ByVal pIntegerObj As Object) As Integer?
-        ' The one-argument form passes False, so an empty string is not treated as null here and
-        ' CInt("") throws InvalidCastException.
-        Return NullToNullableInt(pIntegerObj, False)
+        ' The one-argument form passes True, so an empty string is treated as null here and
+        ' gives Nothing.
+        Return NullToNullableInt(pIntegerObj, True)
     End Function
 
     ''' <summary>
